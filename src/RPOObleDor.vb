@@ -1,0 +1,10 @@
+Imports Fennoren.Shopaid
+Imports Fennoren.Shopaid4Sql
+
+''' <summary>
+''' Pairs with the designer partial class, which builds every band and cell.
+''' </summary>
+Public Class RPOObleDor
+
+
+End Class
