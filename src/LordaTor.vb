@@ -429,7 +429,7 @@ Public Class LordaTor
             Errorcheck = "40"
 
             objPrint.cellTotalQty.Text = Format(TotalQuantity, PrecisionQty)
-            objPrint.cellTotalMRP.Text = Format(TotalMop, PrecisionAmt)
+            objPrint.celltotMRPTotal.Text = Format(TotalMop, PrecisionAmt)
             Errorcheck = "41"
             objPrint.cellTotTaxVal.Text = Format(TotalTaxAmount, PrecisionAmt)
             objPrint.TotalBasicAmt.Text = Format(TotalBasicAmt, PrecisionAmt)

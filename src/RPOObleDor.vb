@@ -6,5 +6,8 @@ Imports Fennoren.Shopaid4Sql
 ''' </summary>
 Public Class RPOObleDor
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 
 End Class
