@@ -8,8 +8,10 @@ Namespace Global.Fennoren.Web.Help
     ''' </summary>
     Public Class Helper
 
+        Private Shared ReadOnly ConnectionString As String = ConfigurationManager.ConnectionStrings("Shopaid").ConnectionString
+
         Public Shared Function GetConnection() As DbConnection
-            Return New NpgsqlConnection(ConfigurationManager.ConnectionStrings("Shopaid").ConnectionString)
+            Return New NpgsqlConnection(ConnectionString)
         End Function
 
         Public Shared Function GetOptionValue4ParamKey(ByVal ParamKey As String, ByVal StoreCode As Integer, ByVal Con As DbConnection, ByVal Trans As DbTransaction) As String
