@@ -369,7 +369,7 @@ Public Class LordaTor
                             XRTref = New XRTableCell
                             XRTref.Width = 100
                             XRTref.Font = Fontstl
-                            XRTref.Text = Format(Val(TaxRow("BasicAmount")), PrecisionCost)
+                            XRTref.Text = Format(Val(TaxRow("BasicAmount")), PrecisionAmt)
                             XRTref.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                             XRTref.BorderColor = System.Drawing.Color.Black
                             XRTref.Borders = DevExpress.XtraPrinting.BorderSide.Bottom Or DevExpress.XtraPrinting.BorderSide.Right
@@ -378,7 +378,7 @@ Public Class LordaTor
                             XRTref = New XRTableCell
                             XRTref.Width = 100
                             XRTref.Font = Fontstl
-                            XRTref.Text = Format(Val(TaxRow("TaxValue")), PrecisionCost)
+                            XRTref.Text = Format(Val(TaxRow("TaxValue")), PrecisionAmt)
                             XRTref.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                             XRTref.BorderColor = System.Drawing.Color.Black
                             XRTref.Borders = DevExpress.XtraPrinting.BorderSide.Bottom Or DevExpress.XtraPrinting.BorderSide.Right
@@ -387,7 +387,7 @@ Public Class LordaTor
                             XRTref = New XRTableCell
                             XRTref.Width = 100
                             XRTref.Font = Fontstl
-                            XRTref.Text = Format(Val(TaxRow("DiscountValue")), PrecisionCost)
+                            XRTref.Text = Format(Val(TaxRow("DiscountValue")), PrecisionAmt)
                             XRTref.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                             XRTref.BorderColor = System.Drawing.Color.Black
                             XRTref.Borders = DevExpress.XtraPrinting.BorderSide.Bottom Or DevExpress.XtraPrinting.BorderSide.Right
@@ -396,7 +396,7 @@ Public Class LordaTor
                             XRTref = New XRTableCell
                             XRTref.Width = 100
                             XRTref.Font = Fontstl
-                            XRTref.Text = Format(Val(TaxRow("TotalValue")), PrecisionCost)
+                            XRTref.Text = Format(Val(TaxRow("TotalValue")), PrecisionAmt)
                             XRTref.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
                             XRTref.BorderColor = System.Drawing.Color.Black
                             XRTref.Borders = DevExpress.XtraPrinting.BorderSide.Bottom Or DevExpress.XtraPrinting.BorderSide.Right
