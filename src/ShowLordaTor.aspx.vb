@@ -13,9 +13,7 @@ Public Class ShowLordaTor
             .IsPending = False
             .Type = "POCopy"
 
-            ' Going through Object makes this a runtime cast, so a print object that is not an
-            ' XtraReport fails on every load.
-            rptViewer.Report = CType(CObj(.CreatePrint), DevExpress.XtraReports.UI.XtraReport)
+            rptViewer.Report = CType(.CreatePrint, DevExpress.XtraReports.UI.XtraReport)
         End With
     End Sub
 
