@@ -1,5 +1,5 @@
 Imports Fennoren.Shopaid
-Imports Fennoren.Shopaid4Sql
+Imports Fennoren.Shopaid.Data4Sql
 
 ''' <summary>
 ''' Pairs with the designer partial class, which builds every band and cell.
