@@ -122,7 +122,7 @@ Public Class LordaTor
         Try
 
             Dim POCopyDetailXML As String
-            Dim xd As XmlDocument, ds As DataSet, CSTLSTAmount As Double, XRTref As XRTableCell
+            Dim xd As XmlDocument, ds As DataSet, XRTref As XRTableCell
             Dim sbStoreAddress As New StringBuilder, sbSupplierAddress As New StringBuilder
             Dim sbStoreName As New StringBuilder
             Dim xn As XmlNode, ctyname As String, objCity As City, Cur As Currency
@@ -135,8 +135,6 @@ Public Class LordaTor
             Dim TotalTaxAmount As Double = 0.0, TotalQuantity As Double = 0.0, TotalMop As Double = 0.0
             Dim ClientName As String
             Dim TotalgrandTotal As Double = 0.0, TotalTotalValue As Double = 0.0, TotalDiscValue As Double = 0.0, TotalBasicAmt As Double = 0.0
-            CSTLSTAmount = 0.0
-            Dim pk(1) As DataColumn
 
             Con = Helper.GetConnection
             If Con.State <> ConnectionState.Open Then Con.Open()
@@ -217,8 +215,6 @@ Public Class LordaTor
             ds.Tables(0).AcceptChanges()
             Errorcheck = "8"
 
-            Dim count As Integer
-            count = ds.Tables(0).Rows.Count
             Errorcheck = "9"
             For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
                 TotalTotalValue = TotalTotalValue + ds.Tables(0).Rows(i)("TotalValue")
@@ -333,8 +329,6 @@ Public Class LordaTor
 
             Taxtable.AcceptChanges()
             Errorcheck = "29"
-            Dim Fontnm As String = "Tahoma"
-            Dim Fontsz As Integer = 8
             Dim Fontstl As New Font("Tahoma", 8.25, FontStyle.Bold)
             Errorcheck = "30"
             If Taxtable.Rows.Count > 0 Then
