@@ -132,7 +132,7 @@ Public Class LordaTor
             Dim sr As System.IO.StringReader
             Dim objSupplier As Supplier
             Dim PrecisionAmt As String, PrecisionCost As String, PrecisionQty As String, objStore As Store
-            Dim TotalTaxAmount As Double = 0.0, TotalQuantity As Double = 0.0, TotalMop As Double = 0.0
+            Dim TotalTaxAmount As Double = 0.0, TotalQuantity As Double = 0.0, TotalMRP As Double = 0.0
             Dim ClientName As String
             Dim TotalgrandTotal As Double = 0.0, TotalTotalValue As Double = 0.0, TotalDiscValue As Double = 0.0, TotalBasicAmt As Double = 0.0
 
@@ -220,7 +220,7 @@ Public Class LordaTor
                 TotalTotalValue = TotalTotalValue + ds.Tables(0).Rows(i)("TotalValue")
                 TotalDiscValue = TotalDiscValue + ds.Tables(0).Rows(i)("DiscountAmt")
                 TotalgrandTotal = TotalgrandTotal + ds.Tables(0).Rows(i)("GrandTotal")
-                TotalMop = TotalMop + ds.Tables(0).Rows(i)("TotalMRP")
+                TotalMRP = TotalMRP + ds.Tables(0).Rows(i)("TotalMRP")
                 TotalTaxAmount = TotalTaxAmount + ds.Tables(0).Rows(i)("Vat")
                 TotalQuantity = TotalQuantity + ds.Tables(0).Rows(i)("StockOrdered")
                 TotalBasicAmt = TotalBasicAmt + ds.Tables(0).Rows(i)("BasicAmt")
@@ -423,7 +423,7 @@ Public Class LordaTor
             Errorcheck = "40"
 
             objPrint.cellTotalQty.Text = Format(TotalQuantity, PrecisionQty)
-            objPrint.celltotMRPTotal.Text = Format(TotalMop, PrecisionAmt)
+            objPrint.celltotMRPTotal.Text = Format(TotalMRP, PrecisionAmt)
             Errorcheck = "41"
             objPrint.cellTotTaxVal.Text = Format(TotalTaxAmount, PrecisionAmt)
             objPrint.TotalBasicAmt.Text = Format(TotalBasicAmt, PrecisionAmt)
